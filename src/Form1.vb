@@ -4,7 +4,7 @@ Public Class Form1
     ''' field is non-empty, so there are four branches that differ only in the text written.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim openFile As New SaveFileDialog()
+        Dim saveFile As New SaveFileDialog()
 
         ' Only an exactly empty field is refused; a field holding just spaces passes and gets
         ' written as typed.
@@ -17,7 +17,7 @@ Public Class Form1
                 'icon and label is not inserted
                 If TextBox3.Text = "" Then
 
-                    With openFile
+                    With saveFile
                         .Filter = "Autorun File (*.inf)|*.inf"
                         ' With DefaultExt "inf", the suggested name is saved as autorun.inf.
                         .FileName = "autorun"
@@ -29,7 +29,7 @@ Public Class Form1
 
                         ' vbOK has the same value as DialogResult.OK; on cancel, nothing is
                         ' written.
-                        If openFile.ShowDialog() = vbOK Then
+                        If saveFile.ShowDialog() = vbOK Then
                             ' False means an existing file is replaced rather than appended to.
                             ' OverwritePrompt has already asked the user.
                             Dim file As New System.IO.StreamWriter(.FileName, False)
@@ -42,7 +42,7 @@ Public Class Form1
                     End With
                     'end - icon and label not inserted
                 Else
-                    With openFile
+                    With saveFile
                         .Filter = "Autorun File (*.inf)|*.inf"
                         .FileName = "autorun"
                         .DefaultExt = "inf"
@@ -51,7 +51,7 @@ Public Class Form1
                         .OverwritePrompt = True
                         .Title = "AutorRun Maker - Save"
 
-                        If openFile.ShowDialog() = vbOK Then
+                        If saveFile.ShowDialog() = vbOK Then
                             Dim file As New System.IO.StreamWriter(.FileName, False)
                             file.Write("[autorun]" + vbCrLf + "open=" + TextBox1.Text + vbCrLf + "label=" + TextBox3.Text)
                             file.Close()
@@ -64,7 +64,7 @@ Public Class Form1
             ElseIf TextBox3.Text = "" Then
                 'without label, but with icon file inserted
 
-                With openFile
+                With saveFile
                     .Filter = "Autorun File (*.inf)|*.inf"
                     .FileName = "autorun"
                     .DefaultExt = "inf"
@@ -73,7 +73,7 @@ Public Class Form1
                     .OverwritePrompt = True
                     .Title = "AutorRun Maker - Save"
 
-                    If openFile.ShowDialog() = vbOK Then
+                    If saveFile.ShowDialog() = vbOK Then
                         Dim file As New System.IO.StreamWriter(.FileName, False)
                         file.Write("[autorun]" + vbCrLf + "open=" + TextBox1.Text + vbCrLf + "icon=" + TextBox2.Text)
                         file.Close()
@@ -84,7 +84,7 @@ Public Class Form1
             Else
                 'all file is inserted
 
-                With openFile
+                With saveFile
                     .Filter = "Autorun File (*.inf)|*.inf"
                     .FileName = "autorun"
                     .DefaultExt = "inf"
@@ -93,7 +93,7 @@ Public Class Form1
                     .OverwritePrompt = True
                     .Title = "AutorRun Maker - Save"
 
-                    If openFile.ShowDialog() = vbOK Then
+                    If saveFile.ShowDialog() = vbOK Then
                         Dim file As New System.IO.StreamWriter(.FileName, False)
                         ' Keys always come in the order open, icon, label, one per line.
                         file.Write("[autorun]" + vbCrLf + "open=" + TextBox1.Text + vbCrLf + "icon=" + TextBox2.Text + vbCrLf + "label=" + TextBox3.Text)
